@@ -72,8 +72,7 @@ Public Class Form1
 
         End If
         ShowInformational = GetSetting("RaptorsNest", "Settings", "ShowInformational", False)
-        ' Registry value names ignore case, so this reads the value saved under "ShowLastCode".
-        ShowLastCode = GetSetting("RaptorsNest", "Settings", "ShowLAstCode", False)
+        ShowLastCode = GetSetting("RaptorsNest", "Settings", "ShowLastCode", False)
         ' Panel1.Visible must be set before RelocatePics, which picks the picture position from
         ' it.
         Panel1.Visible = ShowInformational
@@ -135,6 +134,13 @@ Public Class Form1
         MessageWhenLost = GetSetting("RaptorsNest", "Settings", "MessageWhenLost", True)
         MessageWhenUnlocked = GetSetting("RaptorsNest", "Settings", "MessageWhenUnlocked", True)
 
+    End Sub
+
+    ''' <summary>
+    ''' Hiding in Load is undone when the form is first shown, so start-in-tray hides it again here.
+    ''' </summary>
+    Private Sub Form1_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+        If StartInSystemTray Then Me.Visible = False
     End Sub
 
     Dim ReceivedText As String

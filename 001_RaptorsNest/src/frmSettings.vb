@@ -14,7 +14,7 @@ Public Class FrmSettings
     Form1.Label9.Text = ComputerName
     FrmPanel.ThirteenForm1.Text = ComputerName
     Form1.lblActiveIndicator0.Width = Form1.Label9.Width
-    Form1.NotyIcon.Text = "Raptor's Next" & vbNewLine & ComputerName
+    Form1.NotyIcon.Text = "Raptor's Nest" & vbNewLine & ComputerName
     If ThirteenCheckBox1.Checked Then
       ShowInformational = True
       Form1.Panel1.Visible = True
