@@ -1,0 +1,2 @@
+Public Class FrmContributeLanguage
+End Class

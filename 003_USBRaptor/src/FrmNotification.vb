@@ -1,0 +1,2 @@
+Public Class FrmNotification
+End Class
