@@ -28,6 +28,25 @@ Public Class FormsTests
     End Sub
 
     <Fact>
+    Sub AboutShowsTheTermsWithoutTheLanguagePickerAndLeavesTheMainWindowAlone()
+        Dim Main = Start()
+        WithDialog(Sub() Main.Button5.PerformClick(),
+                   Sub()
+                       WithDialog(Sub() Forms.FrmAbout.Button2.PerformClick(),
+                                  Sub()
+                                      Assert.False(Forms.FrmDisclaimer.ComboBox5.Visible)
+                                      Assert.False(Forms.FrmDisclaimer.Button14.Visible)
+                                      Assert.True(Main.ChkEnableUSBRaptor.Checked)
+                                      Forms.FrmDisclaimer.Close()
+                                  End Sub)
+                       Forms.FrmAbout.Close()
+                   End Sub)
+        Assert.False(DisclaimerCalledFromAbout)
+        Assert.True(Main.ChkEnableUSBRaptor.Checked)
+        Assert.Equal("", Setting("SelectedLanguage"))
+    End Sub
+
+    <Fact>
     Sub SetLanguageWritesTheFileShowsTheDonationMessageInItAndTheMainBoxFollows()
         Reset()
         Dim Message As Form = Nothing
