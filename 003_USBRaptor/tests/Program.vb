@@ -1,6 +1,5 @@
 Imports System.Net.Sockets
 Imports System.Reflection
-Imports System.Text
 Imports USB_Raptor
 
 ''' <summary>
