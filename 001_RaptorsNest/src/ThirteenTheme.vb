@@ -62,25 +62,11 @@ Public Class ThirteenButton
         Dark
     End Enum
 
-    Dim Pressed As Boolean
-
     Public Property AccentColor As Color = Color.DodgerBlue
     Public Property ColorScheme As ColorSchemes = ColorSchemes.Dark
 
-    Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
-        Pressed = True
-        MyBase.OnMouseDown(e)
-        Invalidate()
-    End Sub
-
-    Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
-        Pressed = False
-        MyBase.OnMouseUp(e)
-        Invalidate()
-    End Sub
-
     Protected Overrides Sub OnPaint(e As PaintEventArgs)
-        e.Graphics.Clear(If(Pressed, AccentColor, BackColor))
+        e.Graphics.Clear(BackColor)
         Using Border As New Pen(AccentColor)
             e.Graphics.DrawRectangle(Border, 0, 0, Width - 1, Height - 1)
         End Using
