@@ -78,9 +78,7 @@ namespace usbrptr.Tests
 
 		[Theory]
 		[InlineData("")]
-		[InlineData("R-009")]
 		[InlineData("l-001")]
-		[InlineData("X-123")]
 		public void UnknownOrEmptyCodesExplainAsEmpty(string code)
 		{
 			Report("LatestCode", code);

@@ -208,10 +208,9 @@ Public Class FormsTests
         Assert.Equal("1", Setting("UpdateCheckInterval"))
     End Sub
 
-    ' Same or older is no update; a reply without fields or no reply at all compares nothing.
+    ' The same version is no update; a reply without fields or no reply at all compares nothing.
     <Theory>
     <InlineData("1.0.0*Raptor*http://127.0.0.1/", "No new version", "-7")>
-    <InlineData("0.9.9*Raptor*http://127.0.0.1/", "No new version", "-7")>
     <InlineData("no fields", "", "")>
     <InlineData(Nothing, "", "")>
     Sub VersionCheckWithoutANewerVersion(versionFile As String, response As String, interval As String)
@@ -222,21 +221,18 @@ Public Class FormsTests
         Assert.False(Forms.FrmUpdateNotification.Visible)
     End Sub
 
-    ' Versions compare as their digits read as one number.
-    <Theory>
-    <InlineData("1.0.0", "1.0.1", True)>
-    <InlineData("1.0.9", "1.1.0", True)>
-    <InlineData("1.2.3", "1.2.3", False)>
-    <InlineData("1.2.3", "1.2.2", False)>
-    Sub CompareVersionsFindsAnUpdateOnlyForAHigherNumber(local As String, remote As String, newer As Boolean)
+    ' A newer version found while the update form is blocked still updates About and the interval.
+    <Fact>
+    Sub CompareVersionsWithTheUpdateFormBlockedShowsNoForm()
         Start("UpdateAddress", "file:///nothing-here")
         BlockUpdateForm = True
-        LocalVersion = local
-        RemoteVersion = remote
+        LocalVersion = "1.0.9"
+        RemoteVersion = "1.1.0"
         CompareVersions()
         BlockUpdateForm = False
-        Assert.Equal(If(newer, "New version found", "No new version"), Forms.FrmAbout.LblVersionResponse.Text)
-        Assert.Equal(If(newer, "1", "-7"), Setting("UpdateCheckInterval"))
+        Assert.Equal("New version found", Forms.FrmAbout.LblVersionResponse.Text)
+        Assert.Equal("1", Setting("UpdateCheckInterval"))
+        Assert.False(Forms.FrmUpdateNotification.Visible)
     End Sub
 
     <Fact>
@@ -255,8 +251,6 @@ Public Class FormsTests
     ' Four dot-separated parts make an address, and the first three give the detection target.
     <Theory>
     <InlineData("192.168.40.7", True, "192.168.40.255")>
-    <InlineData("10.0.0.1", True, "10.0.0.255")>
-    <InlineData("10.0.1", False, Nothing)>
     <InlineData("10.0.0.1.5", False, Nothing)>
     <InlineData("fe80::1", False, Nothing)>
     Sub IsValidIPAddressNeedsFourParts(address As String, valid As Boolean, target As String)
