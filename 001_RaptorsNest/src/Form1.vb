@@ -23,8 +23,8 @@ Public Class Form1
             Application.Exit()
         ElseIf DefaultExitAction = 2 Then
             FrmDiagnostics.Close()
-            Me.Visible = False
             Me.ShowInTaskbar = False
+            Me.Visible = False
         Else
             FrmExit.ShowDialog()
         End If
@@ -39,8 +39,8 @@ Public Class Form1
             Application.Exit()
         ElseIf DefaultExitAction = 2 Then
             FrmDiagnostics.Close()
-            Me.Visible = False
             Me.ShowInTaskbar = False
+            Me.Visible = False
 
         Else
             FrmExit.ShowDialog()
@@ -66,8 +66,8 @@ Public Class Form1
         StartInSystemTray = GetSetting("RaptorsNest", "Settings", "StartInSystemTray", False)
         If StartInSystemTray = True Then
 
-            Me.Visible = False
             Me.ShowInTaskbar = False
+            Me.Visible = False
             Me.WindowState = FormWindowState.Minimized
 
         End If
@@ -589,8 +589,8 @@ Public Class Form1
 
     Private Sub ThirteenButton6_Click(sender As Object, e As EventArgs) Handles ThirteenButton6.Click
         FrmDiagnostics.Close()
-        Me.Visible = False
         Me.ShowInTaskbar = False
+        Me.Visible = False
     End Sub
 
     Private Sub ShowPanelToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ShowPanelToolStripMenuItem.Click

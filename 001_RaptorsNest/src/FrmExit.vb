@@ -17,8 +17,8 @@ Public Class FrmExit
         If ThirteenCheckBox1.Checked Then SaveSetting("RaptorsNest", "Settings", "DefaultExitAction", 2)
         Me.Close()
         FrmDiagnostics.Close()
-        Form1.Visible = False
         Form1.ShowInTaskbar = False
+        Form1.Visible = False
     End Sub
 
     Private Sub ThirteenButton3_Click(sender As Object, e As EventArgs) Handles ThirteenButton3.Click

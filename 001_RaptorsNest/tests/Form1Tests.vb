@@ -19,6 +19,7 @@ Public Class Form1Tests
         Dim Main = Launch(True, "StartInSystemTray", "True")
         Assert.False(Main.Visible)
         Assert.False(Main.ShowInTaskbar)
+        Assert.False(OnScreen("Raptor's Nest"))
         Assert.True(Forms.FrmDiagnostics.Visible)
     End Sub
 
@@ -191,6 +192,7 @@ Public Class Form1Tests
         Dim Main = Start("DefaultExitAction", "2")
         Main.ThirteenButton2.PerformClick()
         Assert.False(Main.Visible)
+        Assert.False(OnScreen("Raptor's Nest"))
 
         Main = Start()
         WithDialog(Sub() Main.ThirteenButton1.PerformClick(), Sub() Forms.FrmExit.ThirteenButton3.PerformClick())
@@ -203,6 +205,7 @@ Public Class Form1Tests
                        Forms.FrmExit.ThirteenButton2.PerformClick()
                    End Sub)
         Assert.False(Main.Visible)
+        Assert.False(OnScreen("Raptor's Nest"))
         Assert.Equal("2", Setting("DefaultExitAction"))
 
         Main = Start()
@@ -225,8 +228,10 @@ Public Class Form1Tests
         Dim Main = Start()
         Main.ThirteenButton6.PerformClick()
         Assert.False(Main.Visible)
+        Assert.False(OnScreen("Raptor's Nest"))
         Main.ShowToolStripMenuItem.PerformClick()
-        Assert.True(Main.Visible)
+        Assert.True(OnScreen("Raptor's Nest"))
+        Assert.Equal(New Drawing.Point(200, 100), Main.Location)
 
         Main.ThirteenButton6.PerformClick()
         GetType(Form1).GetMethod("NotyIcon_MouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Main, {Main.NotyIcon, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)})

@@ -79,6 +79,19 @@ Module Program
         Later.Dispose()
     End Sub
 
+    ''' <summary>
+    ''' Whether X shows a window with this title: under Mono a form's Visible can be False while its
+    ''' window is on screen.
+    ''' </summary>
+    Function OnScreen(title As String) As Boolean
+        Pump(300)
+        Using Search = Process.Start(New ProcessStartInfo("xdotool", "search --onlyvisible --name ""^" & title & "$""") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim Found = Search.StandardOutput.ReadToEnd()
+            Search.WaitForExit()
+            Return Found.Trim() <> ""
+        End Using
+    End Function
+
     Function Setting(name As String) As String
         Return GetSetting("RaptorsNest", "Settings", name, "")
     End Function
