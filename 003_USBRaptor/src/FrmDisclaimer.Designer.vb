@@ -124,7 +124,7 @@ Partial Class FrmDisclaimer
         '
         Me.ComboBox5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox5.FormattingEnabled = True
-        Me.ComboBox5.Items.AddRange(New Object() {"Chinese", "English", "French", "Dutch", "German", "Greek", "Hungarian", "Italian", "Korean", "Slovak", "Spanish", "Polish", "Portuguese", "Russian", "Turkish", "Vietnamese"})
+        Me.ComboBox5.Items.AddRange(New Object() {"Chinese", "English", "French", "Dutch", "German", "Greek", "Hungarian", "Italian", "Korean", "Slovak", "Spanish", "Polish", "Portuguese", "Russian", "Turkish", "Vietnamese", "More..."})
         Me.ComboBox5.Location = New System.Drawing.Point(200, 583)
         Me.ComboBox5.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.ComboBox5.Name = "ComboBox5"

@@ -24,6 +24,7 @@ Module ModCheckVersion
             Dim client As New WebClient
             Dim reader As New StreamReader(client.OpenRead(RemoteAddress))
             WebResponse = reader.ReadToEnd
+            reader.Close()
         Catch ex As Exception
             Verbose("Exception: " & ex.Message)
         End Try

@@ -110,6 +110,23 @@ Public Class FormsTests
     End Sub
 
     <Fact>
+    Sub MoreInTheLanguageListOpensTheLanguagesWindowAndKeepsTheLanguage()
+        Reset()
+        Dim Terms = Forms.FrmDisclaimer
+        Terms.Show()
+        Terms.ComboBox5.SelectedItem = "German"
+        Dim Opened As Form = Nothing
+        WithDialog(Sub() Terms.ComboBox5.SelectedItem = "More...",
+                   Sub()
+                       Opened = Topmost()
+                       Opened.Close()
+                   End Sub)
+        Assert.IsType(Of FrmContributeLanguage)(Opened)
+        Assert.Equal("DE", Setting("SelectedLanguage"))
+        Terms.Close()
+    End Sub
+
+    <Fact>
     Sub DetectionListsTheInstancesThatAnswer()
         Dim Main = Start()
         Main.Button2.PerformClick()
@@ -203,8 +220,8 @@ Public Class FormsTests
         Assert.Equal("New version found", Forms.FrmAbout.LblVersionResponse.Text)
         Assert.Equal(msgUpdateClickAndDownload, Main.LnkLblVersion.Text)
         Assert.True(Forms.FrmUpdateNotification.Visible)
-        Assert.Contains("1.0.1", Forms.FrmUpdateNotification.Label1.Text)
-        Assert.Equal("http://127.0.0.1/USBRaptor.zip", Forms.FrmUpdateNotification.LinkLabel1.Text)
+        Assert.Equal(msgRaptorUpdate & " 1.0.1", Forms.FrmUpdateNotification.Label1.Text)
+        Assert.Equal(msgDownload, Forms.FrmUpdateNotification.LinkLabel1.Text)
         Assert.Equal("1", Setting("UpdateCheckInterval"))
     End Sub
 
@@ -219,6 +236,36 @@ Public Class FormsTests
         Assert.Equal("", Main.LnkLblVersion.Text)
         Assert.Equal(interval, Setting("UpdateCheckInterval"))
         Assert.False(Forms.FrmUpdateNotification.Visible)
+    End Sub
+
+    ' Each check lets go of its connection, so the third check in a run reaches the server too.
+    <Fact>
+    Sub RepeatedVersionChecksEachGetAnAnswer()
+        Dim Responses As New List(Of String)
+        Using Server As New Net.HttpListener()
+            Server.Prefixes.Add("http://127.0.0.1:8765/")
+            Server.Start()
+            Task.Run(Sub()
+                         Do
+                             Dim Response = Server.GetContext().Response
+                             Dim Body = Text.Encoding.ASCII.GetBytes("1.0.0*Raptor*http://127.0.0.1/")
+                             Response.ContentLength64 = Body.Length
+                             Response.OutputStream.Write(Body, 0, Body.Length)
+                             Response.Close()
+                         Loop
+                     End Sub)
+            Dim Main = Start("UpdateAddress", "http://127.0.0.1:8765/v.txt")
+            WithDialog(Sub() Main.Button5.PerformClick(),
+                       Sub()
+                           For Check = 1 To 3
+                               Forms.FrmAbout.LblVersionResponse.Text = ""
+                               Forms.FrmAbout.Button1.PerformClick()
+                               Responses.Add(Forms.FrmAbout.LblVersionResponse.Text)
+                           Next
+                           Forms.FrmAbout.Close()
+                       End Sub)
+        End Using
+        Assert.Equal({"No new version", "No new version", "No new version"}, Responses)
     End Sub
 
     ' A newer version found while the update form is blocked still updates About and the interval.
