@@ -22,6 +22,9 @@ Public Class FrmPanel
         Me.Left = GetSetting("RaptorsNest", "Settings", "PanelWindowLeft", 5)
         ' ComputerName must be set before the panel is shown.
         ThirteenForm1.Text = ComputerName
+        ' Under Mono, Form1's early label changes leave PictureBox1 stacked over the x; showing the x again puts it back on top.
+        ThirteenButton2.Visible = False
+        ThirteenButton2.Visible = True
     End Sub
 
     Private Sub ThirteenForm1_Click(sender As Object, e As EventArgs) Handles ThirteenForm1.Click

@@ -254,7 +254,8 @@ Public Class Form1Tests
         Dim Panel = Forms.FrmPanel
         Assert.Equal(New Drawing.Point(5, 5), Panel.Location)
         Panel.Location = New Drawing.Point(400, 300)
-        Panel.ThirteenButton2.PerformClick()
+        MouseClick(Panel.ThirteenButton2)
+        Assert.False(Panel.Visible)
         Assert.Equal("300", Setting("PanelWindowTop"))
         Main.ThirteenButton7.PerformClick()
         Pump(200)

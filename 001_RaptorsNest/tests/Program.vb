@@ -92,6 +92,14 @@ Module Program
         End Using
     End Function
 
+    ''' <summary>Clicks the middle of the control with X's mouse, as a user would, so that what lies over it takes the click.</summary>
+    Sub MouseClick(target As Control)
+        Pump(300)
+        Dim Middle = target.PointToScreen(New Drawing.Point(target.Width \ 2, target.Height \ 2))
+        Process.Start("xdotool", "mousemove " & Middle.X & " " & Middle.Y & " click 1").WaitForExit()
+        Pump(300)
+    End Sub
+
     Function Setting(name As String) As String
         Return GetSetting("RaptorsNest", "Settings", name, "")
     End Function
