@@ -271,9 +271,9 @@ Public Class FrmDisclaimer
         Else
 
         End If
-        ' This checks only that the file exists, so if the write above failed, a file left from an
-        ' earlier choice is loaded instead.
-        If File.Exists(Application.StartupPath & "\activelang.dat") Then
+        ' The texts are loaded only when the file holds the chosen language, so that a failed write
+        ' loads no file left from an earlier choice.
+        If File.Exists(Application.StartupPath & "\activelang.dat") AndAlso File.ReadAllText(Application.StartupPath & "\activelang.dat") = My.Resources.ResourceManager.GetString(SelectedLanguage) Then
             LoadTexts()
             MessageBox.Show(Me, msgPleaseDonate & vbCrLf & mgsDonationExplain1 & vbCrLf & mgsDonationExplain2, "USB Raptor", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else

@@ -21,10 +21,9 @@ Module ModCheckVersion
         Dim WebResponse As String = Nothing
         Verbose("Checking for web contents")
         Try
-            Dim client As New WebClient
-            Dim reader As New StreamReader(client.OpenRead(RemoteAddress))
-            WebResponse = reader.ReadToEnd
-            reader.Close()
+            Using client As New WebClient, reader As New StreamReader(client.OpenRead(RemoteAddress))
+                WebResponse = reader.ReadToEnd
+            End Using
         Catch ex As Exception
             Verbose("Exception: " & ex.Message)
         End Try
@@ -85,12 +84,12 @@ Module ModCheckVersion
     Public Sub CompareVersions()
         'Converse to numbers only
         Verbose("Converting version to plain numbers ")
-        Dim SLv, SRv As Integer
-        SLv = Replace(LocalVersion, ".", "")
-        SRv = Replace(RemoteVersion, ".", "")
-        ' Only a strictly higher remote number counts as an update. Equal or lower numbers reset
-        ' the link label.
-        If SRv - SLv > 0 Then
+        Dim SLv As Version = Nothing, SRv As Version = Nothing
+        Version.TryParse(LocalVersion, SLv)
+        Version.TryParse(RemoteVersion, SRv)
+        ' Only a strictly higher remote version counts as an update. Equal, lower or unreadable
+        ' versions reset the link label.
+        If SRv > SLv Then
             Verbose("Update available! ")
             If (ShowArmNotifications And BlockUpdateForm = False) Then
                 FrmNotification.Label2.Text = msgRaptorUpdate

@@ -225,9 +225,12 @@ Public Class FormsTests
         Assert.Equal("1", Setting("UpdateCheckInterval"))
     End Sub
 
-    ' The same version is no update; a reply without fields or no reply at all compares nothing.
+    ' The same version is no update, nor is a lower one with a two-digit part or one that is no number;
+    ' a reply without fields or no reply at all compares nothing.
     <Theory>
     <InlineData("1.0.0*Raptor*http://127.0.0.1/", "No new version", "-7")>
+    <InlineData("0.9.10*Raptor*http://127.0.0.1/", "No new version", "-7")>
+    <InlineData("beta*Raptor*http://127.0.0.1/", "No new version", "-7")>
     <InlineData("no fields", "", "")>
     <InlineData(Nothing, "", "")>
     Sub VersionCheckWithoutANewerVersion(versionFile As String, response As String, interval As String)
