@@ -96,6 +96,7 @@ Public Class Form1
 
         ' This binds the fixed listening port. Load fails here if another process already holds
         ' it.
+        subscriber.Close()
         subscriber = New UdpClient(CInt(LocalServerPort))
 
         UdpTimer.Enabled = True
@@ -494,6 +495,7 @@ Public Class Form1
         ' The tray icon is hidden on close so it does not stay in the notification area after the
         ' process ends.
         NotyIcon.Visible = False
+        publisher.Close()
     End Sub
 
     ''' <summary>
@@ -505,7 +507,7 @@ Public Class Form1
         If PictureBox1.Width > lblStatus.Width Then
             lblStatus.Left = PictureBox1.Left + ((PictureBox1.Width - lblStatus.Width) / 2)
         Else
-            lblStatus.Left = PictureBox1.Left - ((PictureBox1.Width - lblStatus.Width) / 2)
+            lblStatus.Left = PictureBox1.Left - ((lblStatus.Width - PictureBox1.Width) / 2)
         End If
     End Sub
 
