@@ -1,5 +1,4 @@
 using Microsoft.VisualBasic;
-using Microsoft.VisualBasic.CompilerServices;
 using System;
 
 namespace usbrptr
@@ -20,35 +19,28 @@ namespace usbrptr
 		/// </summary>
 		public string function1(string param1, string param2)
 		{
-			ProjectData.ClearProjectError();
-			checked
+			string result;
+			try
 			{
-				string result;
-				try
+				string setting = Interaction.GetSetting("Raptor", "Reporting", "LatestCode", "");
+				// Uses the non-short-circuit |, so both comparisons always run. The match is
+				// case-sensitive.
+				if (param1 == "about" | param2 == "about")
 				{
-					string setting = Interaction.GetSetting("Raptor", "Reporting", "LatestCode", "");
-					// Uses the non-short-circuit |, so both comparisons always run. The match is
-					// case-sensitive because textCompare is false.
-					bool flag = Operators.CompareString(param1, "about", false) == 0 | Operators.CompareString(param2, "about", false) == 0;
-					if (flag)
-					{
-						result = " returns code";
-					}
-					else
-					{
-						result = setting;
-					}
+					result = " returns code";
 				}
-				catch (Exception ex)
+				else
 				{
-					ProjectData.SetProjectError(ex);
-					// This path returns "err", while every other function returns an empty string
-					// on failure.
-					result = "err";
-					ProjectData.ClearProjectError();
+					result = setting;
 				}
-				return result;
 			}
+			catch (Exception)
+			{
+				// This path returns "err", while every other function returns an empty string
+				// on failure.
+				result = "err";
+			}
+			return result;
 		}
 
 		/// <summary>
@@ -57,115 +49,35 @@ namespace usbrptr
 		/// </summary>
 		public string function2(string param1, string param2)
 		{
-			ProjectData.ClearProjectError();
-			checked
+			string result;
+			try
 			{
-				string result;
-				try
+				string setting = Interaction.GetSetting("Raptor", "Reporting", "LatestCode", "");
+				if (param1 == "about" | param2 == "about")
 				{
-					string setting = Interaction.GetSetting("Raptor", "Reporting", "LatestCode", "");
-					bool flag = Operators.CompareString(param1, "about", false) == 0 | Operators.CompareString(param2, "about", false) == 0;
-					if (flag)
+					result = "returns explained code, accepter parameters (1or2): \"filter\" or nothing";
+				}
+				else
+				{
+					if (param1 == "filter" | param2 == "filter")
 					{
-						result = "returns explained code, accepter parameters (1or2): \"filter\" or nothing";
-					}
-					else
-					{
-						bool flag2 = Operators.CompareString(param1, "filter", false) == 0 | Operators.CompareString(param2, "filter", false) == 0;
-						if (flag2)
-						{
-							// The filter form reduces a code to its state. R-003 maps to the same
-							// "Locked" as the L codes, and R-010 maps to the same "Armed" as
-							// Any code missing from this list gives an empty string.
-							switch (setting)
-							{
-								case "L-000":
-								case "L-001":
-								case "L-002":
-								case "L-003":
-									result = "Locked";
-									break;
-								case "U-000":
-								case "U-001":
-								case "U-002":
-								case "U-009":
-								case "U-010":
-									result = "Unlocked";
-									break;
-								case "W-001":
-									result = "Wrong Key";
-									break;
-								case "W-002":
-									result = "Wrong Pass";
-									break;
-								case "W-003":
-									result = "Wrong Login";
-									break;
-								case "R-001":
-									result = "Start";
-									break;
-								case "R-002":
-									result = "End";
-									break;
-								case "R-003":
-									result = "Locked";
-									break;
-								case "R-004":
-									result = "Armed";
-									break;
-								case "R-005":
-									result = "Disarmed";
-									break;
-								case "R-006":
-									result = "Disabled";
-									break;
-								case "R-007":
-									result = "Enabled";
-									break;
-								case "R-008":
-									result = "Disabled";
-									break;
-								case "R-010":
-									result = "Armed";
-									break;
-								default:
-									result = "";
-									break;
-							}
-							// Returns early, so the detailed switch below runs only when "filter"
-							// is absent from both parameters.
-							return result;
-						}
-						// Detailed form. Every code in the filter switch must also appear here,
-						// otherwise the two forms disagree on which codes are known.
+						// The filter form reduces a code to its state. R-003 maps to the same
+						// "Locked" as the L codes, and R-010 maps to the same "Armed" as
+						// Any code missing from this list gives an empty string.
 						switch (setting)
 						{
 							case "L-000":
+							case "L-001":
+							case "L-002":
+							case "L-003":
 								result = "Locked";
 								break;
-							case "L-001":
-								result = "Locked - USB";
-								break;
-							case "L-002":
-								result = "Locked - Remote";
-								break;
-							case "L-003":
-								result = "Locked - Tray";
-								break;
 							case "U-000":
-								result = "Unlocked";
-								break;
 							case "U-001":
-								result = "Unlocked - USB";
-								break;
 							case "U-002":
-								result = "Unlocked - Pass";
-								break;
 							case "U-009":
-								result = "Unlocked - Network";
-								break;
 							case "U-010":
-								result = "Unlocked - Serial";
+								result = "Unlocked";
 								break;
 							case "W-001":
 								result = "Wrong Key";
@@ -183,16 +95,16 @@ namespace usbrptr
 								result = "End";
 								break;
 							case "R-003":
-								result = "Locked - Heartbeat";
+								result = "Locked";
 								break;
 							case "R-004":
-								result = "Armed - Heartbeat";
+								result = "Armed";
 								break;
 							case "R-005":
-								result = "Disarmed - Heartbeat";
+								result = "Disarmed";
 								break;
 							case "R-006":
-								result = "Disabled - Heartbeat";
+								result = "Disabled";
 								break;
 							case "R-007":
 								result = "Enabled";
@@ -207,46 +119,111 @@ namespace usbrptr
 								result = "";
 								break;
 						}
+						// Returns early, so the detailed switch below runs only when "filter"
+						// is absent from both parameters.
+						return result;
+					}
+					// Detailed form. Every code in the filter switch must also appear here,
+					// otherwise the two forms disagree on which codes are known.
+					switch (setting)
+					{
+						case "L-000":
+							result = "Locked";
+							break;
+						case "L-001":
+							result = "Locked - USB";
+							break;
+						case "L-002":
+							result = "Locked - Remote";
+							break;
+						case "L-003":
+							result = "Locked - Tray";
+							break;
+						case "U-000":
+							result = "Unlocked";
+							break;
+						case "U-001":
+							result = "Unlocked - USB";
+							break;
+						case "U-002":
+							result = "Unlocked - Pass";
+							break;
+						case "U-009":
+							result = "Unlocked - Network";
+							break;
+						case "U-010":
+							result = "Unlocked - Serial";
+							break;
+						case "W-001":
+							result = "Wrong Key";
+							break;
+						case "W-002":
+							result = "Wrong Pass";
+							break;
+						case "W-003":
+							result = "Wrong Login";
+							break;
+						case "R-001":
+							result = "Start";
+							break;
+						case "R-002":
+							result = "End";
+							break;
+						case "R-003":
+							result = "Locked - Heartbeat";
+							break;
+						case "R-004":
+							result = "Armed - Heartbeat";
+							break;
+						case "R-005":
+							result = "Disarmed - Heartbeat";
+							break;
+						case "R-006":
+							result = "Disabled - Heartbeat";
+							break;
+						case "R-007":
+							result = "Enabled";
+							break;
+						case "R-008":
+							result = "Disabled";
+							break;
+						case "R-010":
+							result = "Armed";
+							break;
+						default:
+							result = "";
+							break;
 					}
 				}
-				catch (Exception ex)
-				{
-					ProjectData.SetProjectError(ex);
-					result = "";
-					ProjectData.ClearProjectError();
-				}
-				return result;
 			}
+			catch (Exception)
+			{
+				result = "";
+			}
+			return result;
 		}
 
 		public string function3(string param1, string param2)
 		{
-			ProjectData.ClearProjectError();
-			checked
+			string result;
+			try
 			{
-				string result;
-				try
+				// Reads Status rather than LatestCode and returns it untranslated.
+				string setting = Interaction.GetSetting("Raptor", "Reporting", "Status", "");
+				if (param1 == "about" | param2 == "about")
 				{
-					// Reads Status rather than LatestCode and returns it untranslated.
-					string setting = Interaction.GetSetting("Raptor", "Reporting", "Status", "");
-					bool flag = Operators.CompareString(param1, "about", false) == 0 | Operators.CompareString(param2, "about", false) == 0;
-					if (flag)
-					{
-						result = "returns status";
-					}
-					else
-					{
-						result = setting;
-					}
+					result = "returns status";
 				}
-				catch (Exception ex)
+				else
 				{
-					ProjectData.SetProjectError(ex);
-					result = "";
-					ProjectData.ClearProjectError();
+					result = setting;
 				}
-				return result;
 			}
+			catch (Exception)
+			{
+				result = "";
+			}
+			return result;
 		}
 
 		/// <summary>
@@ -254,30 +231,23 @@ namespace usbrptr
 		/// </summary>
 		public string function4(string param1, string param2)
 		{
-			ProjectData.ClearProjectError();
-			checked
+			string result;
+			try
 			{
-				string result;
-				try
+				if (param1 == "about" | param2 == "about")
 				{
-					bool flag = Operators.CompareString(param1, "about", false) == 0 | Operators.CompareString(param2, "about", false) == 0;
-					if (flag)
-					{
-						result = "  function 4 is for future use ";
-					}
-					else
-					{
-						result = "";
-					}
+					result = "  function 4 is for future use ";
 				}
-				catch (Exception ex)
+				else
 				{
-					ProjectData.SetProjectError(ex);
 					result = "";
-					ProjectData.ClearProjectError();
 				}
-				return result;
 			}
+			catch (Exception)
+			{
+				result = "";
+			}
+			return result;
 		}
 
 		/// <summary>
@@ -285,9 +255,8 @@ namespace usbrptr
 		/// </summary>
 		public string function20(string param1, string param2)
 		{
-			bool flag = Operators.CompareString(param1, "about", false) == 0 | Operators.CompareString(param2, "about", false) == 0;
 			string result;
-			if (flag)
+			if (param1 == "about" | param2 == "about")
 			{
 				result = "  Credits to Petra Lindqvist ";
 			}

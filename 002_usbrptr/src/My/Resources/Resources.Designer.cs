@@ -16,14 +16,14 @@ namespace usbrptr.My.Resources
 		[EditorBrowsable(EditorBrowsableState.Advanced)]
 		internal static ResourceManager ResourceManager
 		{
-			get {
-		ResourceManager val = resourceMan;
-		if (object.ReferenceEquals(val, null))
-		{
-			ResourceManager val2 = resourceMan = new ResourceManager("usbrptr.Resources", typeof(Resources).Assembly);
-		}
-		return resourceMan;
-	}
+			get
+			{
+				if (object.ReferenceEquals(resourceMan, null))
+				{
+					resourceMan = new ResourceManager("usbrptr.Resources", typeof(Resources).Assembly);
+				}
+				return resourceMan;
+			}
 		}
 		[EditorBrowsable(EditorBrowsableState.Advanced)]
 		internal static CultureInfo Culture
