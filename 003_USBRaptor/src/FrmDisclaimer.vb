@@ -6,7 +6,7 @@ Imports Microsoft.Win32
 
 Public Class FrmDisclaimer
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        SaveSetting("Raptor", "Setting", "TermsAccepted", CStr(False)) 'Terms and conditions not confirmed
+        SaveSetting("Raptor", "Setting", "TermsAccepted", False) 'Terms and conditions not confirmed
         FrmMain.Close()
         Me.Close()
         FrmAbout.Close()
@@ -35,7 +35,7 @@ Public Class FrmDisclaimer
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         TermsAccepted = True
-        SaveSetting("Raptor", "Setting", "TermsAccepted", CStr(True)) 'Terms and conditions confirmed
+        SaveSetting("Raptor", "Setting", "TermsAccepted", True) 'Terms and conditions confirmed
         Me.Close()
         FrmMain.NtIcn.Visible = True
     End Sub

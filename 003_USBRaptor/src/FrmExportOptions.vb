@@ -2,16 +2,16 @@ Public Class FrmExportOptions
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Set before the export runs so the choice is already in place.
         ExportPasswordToo = CheckBox1.Checked
-        Global.USB_Raptor.My.Forms.FrmMain.ExportSettings()
+        FrmMain.ExportSettings()
         Me.Close()
     End Sub
 
     Private Sub FrmExportOptions_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.Icon = Global.USB_Raptor.My.Forms.FrmMain.Icon
+        Me.Icon = FrmMain.Icon
         Me.ShowInTaskbar = False
         ' Centres this dialog on FrmMain: main 600 wide at 100, dialog 440 wide gives 180.
-        Me.Left = CInt(Global.USB_Raptor.My.Forms.FrmMain.Left - ((Me.Width - Global.USB_Raptor.My.Forms.FrmMain.Width) / 2))
-        Me.Top = CInt(Global.USB_Raptor.My.Forms.FrmMain.Top - ((Me.Height - Global.USB_Raptor.My.Forms.FrmMain.Height) / 2))
+        Me.Left = FrmMain.Left - ((Me.Width - FrmMain.Width) / 2)
+        Me.Top = FrmMain.Top - ((Me.Height - FrmMain.Height) / 2)
         Me.MaximumSize = Me.Size
         Me.MinimumSize = Me.Size
     End Sub

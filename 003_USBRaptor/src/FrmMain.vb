@@ -11,8 +11,8 @@ Public Class FrmMain
 
     Private Sub FrmMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         NtIcn.Icon = Me.Icon
-        TermsAccepted = CBool(GetSetting("Raptor", "Setting", "TermsAccepted", CStr(False)))
-        PIN = CInt(GetSetting("Raptor", "Setting", "PIN", "0"))
+        TermsAccepted = GetSetting("Raptor", "Setting", "TermsAccepted", False)
+        PIN = GetSetting("Raptor", "Setting", "PIN", 0)
         RemoteAddress = GetSetting("Raptor", "Setting", "UpdateAddress", RemoteAddress)
         LoadTexts()
 

@@ -1,9 +1,9 @@
 Public Class FrmPIN
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        PIN = CInt(MaskedTextBox1.Text)
-        SaveSetting("Raptor", "Setting", "PIN", CStr(PIN))
-        SaveSetting("Raptor", "Setting", "UnMaskPIN", CStr(CheckBox1.Checked))
+        PIN = MaskedTextBox1.Text
+        SaveSetting("Raptor", "Setting", "PIN", PIN)
+        SaveSetting("Raptor", "Setting", "UnMaskPIN", CheckBox1.Checked)
         Close()
         Dispose()
     End Sub
@@ -13,12 +13,12 @@ Public Class FrmPIN
         ShowInTaskbar = False
         ' Centres this form on the main window. Example: main window at Left 100, Width 600, and
         ' this form 420 wide gives 100 - (420 - 600) / 2 = 190.
-        Left = CInt(FrmMain.Left - (Width - FrmMain.Width) / 2)
-        Top = CInt(FrmMain.Top - (Height - FrmMain.Height) / 2)
+        Left = FrmMain.Left - (Width - FrmMain.Width) / 2
+        Top = FrmMain.Top - (Height - FrmMain.Height) / 2
         ' Equal maximum and minimum sizes stop the dialog from being resized.
         MaximumSize = Size
         MinimumSize = Size
-        MaskedTextBox1.Text = CStr(PIN)
+        MaskedTextBox1.Text = PIN
         Populate()
     End Sub
 
@@ -41,7 +41,7 @@ Public Class FrmPIN
     Sub Populate()
         Dim thisUnmask As Boolean
         ' With no stored value, the default is True, so the PIN starts unmasked.
-        thisUnmask = CBool(GetSetting("Raptor", "Setting", "UnMaskPIN", CStr(True)))
+        thisUnmask = GetSetting("Raptor", "Setting", "UnMaskPIN", True)
         ' CheckedChanged fires only when the value changes, so the mask is applied below either
         ' way.
         CheckBox1.Checked = thisUnmask

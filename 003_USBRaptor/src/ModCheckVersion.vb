@@ -32,7 +32,6 @@ Module ModCheckVersion
         If WebResponse <> Nothing Then
             Verbose("Got incoming message: " & WebResponse)
             If (WebResponse.IndexOf("*") > -1) Then
-                Dim delimiter As String = vbNewLine
                 ' Fields are expected as version*codename*link*info*infolink. Fields the response
                 ' does not supply keep the values they already had.
                 Dim substrings() As String = WebResponse.Split("*"c)
