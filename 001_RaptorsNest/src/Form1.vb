@@ -165,15 +165,14 @@ Public Class Form1
             FrmPanel.LblInd.BackColor = Color.FromArgb(158, 158, 158)
         End If
 
-        Dim Data As [Byte]()
+        Dim Data As Byte()
         Dim RemoteIpEndPoint As New IPEndPoint(IPAddress.Any, 0)
 
         Try
             Data = subscriber.Receive(RemoteIpEndPoint)
             ' Matching against ComputerName depends on the sender encoding its text with this same
             ' code page.
-            Dim unicode As Encoding = Encoding.GetEncoding(28597)
-            ReceivedText = unicode.GetString(Data)
+            ReceivedText = Encoding.GetEncoding(28597).GetString(Data)
         Catch ex As Exception
         End Try
 

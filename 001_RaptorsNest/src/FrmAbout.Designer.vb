@@ -28,7 +28,7 @@ Partial Class FrmAbout
         Me.Label9 = New System.Windows.Forms.Label()
         Me.lblActiveIndicator0 = New System.Windows.Forms.Label()
         Me.lblLockText = New System.Windows.Forms.Label()
-        Me.lblArmedText = New System.Windows.Forms.Label()
+        Me.lblVersion = New System.Windows.Forms.Label()
         Me.lblActiveText = New System.Windows.Forms.Label()
         Me.lblMesgText = New System.Windows.Forms.Label()
         Me.PictureBox2 = New System.Windows.Forms.PictureBox()
@@ -55,7 +55,7 @@ Partial Class FrmAbout
         Me.ThirteenForm1.Controls.Add(Me.Label9)
         Me.ThirteenForm1.Controls.Add(Me.lblActiveIndicator0)
         Me.ThirteenForm1.Controls.Add(Me.lblLockText)
-        Me.ThirteenForm1.Controls.Add(Me.lblArmedText)
+        Me.ThirteenForm1.Controls.Add(Me.lblVersion)
         Me.ThirteenForm1.Controls.Add(Me.lblActiveText)
         Me.ThirteenForm1.Controls.Add(Me.lblMesgText)
         Me.ThirteenForm1.Controls.Add(Me.PictureBox2)
@@ -111,14 +111,14 @@ Partial Class FrmAbout
         Me.lblLockText.TabIndex = 19
         Me.lblLockText.Text = "Copyright: Sample Works"
         '
-        'lblArmedText
+        'lblVersion
         '
-        Me.lblArmedText.AutoSize = True
-        Me.lblArmedText.Location = New System.Drawing.Point(109, 48)
-        Me.lblArmedText.Name = "lblArmedText"
-        Me.lblArmedText.Size = New System.Drawing.Size(27, 17)
-        Me.lblArmedText.TabIndex = 18
-        Me.lblArmedText.Text = "ver."
+        Me.lblVersion.AutoSize = True
+        Me.lblVersion.Location = New System.Drawing.Point(109, 48)
+        Me.lblVersion.Name = "lblVersion"
+        Me.lblVersion.Size = New System.Drawing.Size(27, 17)
+        Me.lblVersion.TabIndex = 18
+        Me.lblVersion.Text = "ver."
         '
         'lblActiveText
         '
@@ -249,7 +249,7 @@ Partial Class FrmAbout
     Friend WithEvents lblMesgText As Label
     Friend WithEvents Label8 As Label
     Friend WithEvents lblActiveText As Label
-    Friend WithEvents lblArmedText As Label
+    Friend WithEvents lblVersion As Label
     Friend WithEvents PictureBox3 As PictureBox
     Friend WithEvents Label9 As Label
     Friend WithEvents lblActiveIndicator0 As Label

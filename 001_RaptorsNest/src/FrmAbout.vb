@@ -15,7 +15,7 @@ Public Class FrmAbout
         ' offset of 87.5, placed at 88.
         Me.Top = Form1.Top + (Form1.Height - Me.Height) / 2
         Me.Left = Form1.Left + (Form1.Width - Me.Width) / 2
-        lblArmedText.Text = "ver. " & Application.ProductVersion
+        lblVersion.Text = "ver. " & Application.ProductVersion
         ' The build date is the assembly file's last write time.
         Dim LastModified As Date = File.GetLastWriteTime(System.Reflection.Assembly.GetExecutingAssembly().Location)
         LblDate.Text = "Build: " & LastModified

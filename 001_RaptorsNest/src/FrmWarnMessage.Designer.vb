@@ -25,8 +25,8 @@ Partial Class FrmWarnMessage
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmWarnMessage))
         Me.ThirteenForm1 = New Raptor_sNest.ThirteenForm()
         Me.ThirteenButton2 = New Raptor_sNest.ThirteenButton()
-        Me.lblActiveIndicator = New System.Windows.Forms.Label()
-        Me.lblArmedIndicator = New System.Windows.Forms.Label()
+        Me.lblWarnText = New System.Windows.Forms.Label()
+        Me.lblWarnStatus = New System.Windows.Forms.Label()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.ThirteenForm1.SuspendLayout()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -38,8 +38,8 @@ Partial Class FrmWarnMessage
         Me.ThirteenForm1.BackColor = System.Drawing.Color.FromArgb(CType(CType(50, Byte), Integer), CType(CType(50, Byte), Integer), CType(CType(50, Byte), Integer))
         Me.ThirteenForm1.ColorScheme = Raptor_sNest.ThirteenForm.ColorSchemes.Dark
         Me.ThirteenForm1.Controls.Add(Me.ThirteenButton2)
-        Me.ThirteenForm1.Controls.Add(Me.lblActiveIndicator)
-        Me.ThirteenForm1.Controls.Add(Me.lblArmedIndicator)
+        Me.ThirteenForm1.Controls.Add(Me.lblWarnText)
+        Me.ThirteenForm1.Controls.Add(Me.lblWarnStatus)
         Me.ThirteenForm1.Controls.Add(Me.PictureBox1)
         Me.ThirteenForm1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ThirteenForm1.Font = New System.Drawing.Font("Segoe UI Semilight", 9.75!)
@@ -65,25 +65,25 @@ Partial Class FrmWarnMessage
         Me.ThirteenButton2.Text = "x"
         Me.ThirteenButton2.UseVisualStyleBackColor = False
         '
-        'lblActiveIndicator
+        'lblWarnText
         '
-        Me.lblActiveIndicator.BackColor = System.Drawing.Color.Transparent
-        Me.lblActiveIndicator.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.lblActiveIndicator.Location = New System.Drawing.Point(8, 59)
-        Me.lblActiveIndicator.Name = "lblActiveIndicator"
-        Me.lblActiveIndicator.Size = New System.Drawing.Size(256, 38)
-        Me.lblActiveIndicator.TabIndex = 6
-        Me.lblActiveIndicator.Text = "Message details"
+        Me.lblWarnText.BackColor = System.Drawing.Color.Transparent
+        Me.lblWarnText.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.lblWarnText.Location = New System.Drawing.Point(8, 59)
+        Me.lblWarnText.Name = "lblWarnText"
+        Me.lblWarnText.Size = New System.Drawing.Size(256, 38)
+        Me.lblWarnText.TabIndex = 6
+        Me.lblWarnText.Text = "Message details"
         '
-        'lblArmedIndicator
+        'lblWarnStatus
         '
-        Me.lblArmedIndicator.AutoSize = True
-        Me.lblArmedIndicator.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.lblArmedIndicator.Location = New System.Drawing.Point(12, 38)
-        Me.lblArmedIndicator.Name = "lblArmedIndicator"
-        Me.lblArmedIndicator.Size = New System.Drawing.Size(47, 15)
-        Me.lblArmedIndicator.TabIndex = 7
-        Me.lblArmedIndicator.Text = "Status"
+        Me.lblWarnStatus.AutoSize = True
+        Me.lblWarnStatus.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.lblWarnStatus.Location = New System.Drawing.Point(12, 38)
+        Me.lblWarnStatus.Name = "lblWarnStatus"
+        Me.lblWarnStatus.Size = New System.Drawing.Size(47, 15)
+        Me.lblWarnStatus.TabIndex = 7
+        Me.lblWarnStatus.Text = "Status"
         '
         'PictureBox1
         '
@@ -115,8 +115,8 @@ Partial Class FrmWarnMessage
     End Sub
 
     Friend WithEvents ThirteenForm1 As Raptor_sNest.ThirteenForm
-    Friend WithEvents lblActiveIndicator As Label
+    Friend WithEvents lblWarnText As Label
     Friend WithEvents PictureBox1 As PictureBox
-    Friend WithEvents lblArmedIndicator As Label
+    Friend WithEvents lblWarnStatus As Label
     Friend WithEvents ThirteenButton2 As ThirteenButton
 End Class

@@ -9,10 +9,9 @@ Public Class FrmWarnMessage
 
     Private Sub FrmWarnMessage_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.StartPosition = FormStartPosition.CenterScreen
-        ' WarnText and WarnStatus must be set before loading. The message goes in
-        ' lblActiveIndicator and the status in lblArmedIndicator.
-        lblActiveIndicator.Text = WarnText
-        lblArmedIndicator.Text = WarnStatus
+        ' WarnText and WarnStatus must be set before loading.
+        lblWarnText.Text = WarnText
+        lblWarnStatus.Text = WarnStatus
 
     End Sub
 End Class

@@ -52,9 +52,9 @@ Public Class FrmSettings
     If ThirteenCheckBox7.Checked Then
       ' Start-in-tray is the only setting this handler writes with SaveSetting; the others are
       ' only set in memory.
-      SaveSetting("RaptorsNest", "Settings", "StartInSystemTray", CStr(True))
+      SaveSetting("RaptorsNest", "Settings", "StartInSystemTray", True)
     Else
-      SaveSetting("RaptorsNest", "Settings", "StartInSystemTray", CStr(False))
+      SaveSetting("RaptorsNest", "Settings", "StartInSystemTray", False)
     End If
     StartInSystemTray = ThirteenCheckBox7.Checked
     Form1.RelocatePics()
@@ -67,13 +67,13 @@ Public Class FrmSettings
   End Sub
 
 
-  Private Sub FrmComputerName_Load(sender As Object, e As EventArgs) Handles Me.Load
+  Private Sub FrmSettings_Load(sender As Object, e As EventArgs) Handles Me.Load
     ' Equal minimum and maximum sizes keep the dialog from being resized.
     Me.MaximumSize = Me.Size
     Me.MinimumSize = Me.Size
     ' Centres over Form1, e.g. a 500-high Form1 puts this 434-high form 33 below Form1's top.
-    Me.Top = CInt(Form1.Top + (Form1.Height - Me.Height) / 2)
-    Me.Left = CInt(Form1.Left + (Form1.Width - Me.Width) / 2)
+    Me.Top = Form1.Top + (Form1.Height - Me.Height) / 2
+    Me.Left = Form1.Left + (Form1.Width - Me.Width) / 2
     ThirteenTextBox1.Text = ComputerName
     ThirteenCheckBox1.Checked = ShowInformational
     ThirteenCheckBox2.Checked = ShowLastCode

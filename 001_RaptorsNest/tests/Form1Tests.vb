@@ -92,8 +92,8 @@ Public Class Form1Tests
         Assert.False(Forms.FrmWarnMessage.Visible)
         Report("U-001 . REMOTE_PC . 10:01")
         Assert.True(Forms.FrmWarnMessage.Visible)
-        Assert.Equal("UNLOCKED", Forms.FrmWarnMessage.lblArmedIndicator.Text)
-        Assert.StartsWith("The computer REMOTE_PC just unlocked." & vbCrLf, Forms.FrmWarnMessage.lblActiveIndicator.Text)
+        Assert.Equal("UNLOCKED", Forms.FrmWarnMessage.lblWarnStatus.Text)
+        Assert.StartsWith("The computer REMOTE_PC just unlocked." & vbCrLf, Forms.FrmWarnMessage.lblWarnText.Text)
     End Sub
 
     <Fact>
@@ -120,7 +120,7 @@ Public Class Form1Tests
         Pump(7000)
         Assert.Equal("Lost", Main.lblStatus.Text)
         Assert.Equal("Lost", Forms.FrmPanel.lblActiveText.Text)
-        Assert.Equal("LOST", Forms.FrmWarnMessage.lblArmedIndicator.Text)
+        Assert.Equal("LOST", Forms.FrmWarnMessage.lblWarnStatus.Text)
         Assert.False(Main.TmrLost.Enabled)
     End Sub
 
@@ -268,7 +268,7 @@ Public Class Form1Tests
         Dim Main = Start()
         WithDialog(Sub() Main.ThirteenButton5.PerformClick(),
                    Sub()
-                       Assert.Equal("ver. 1.0.0", Forms.FrmAbout.lblArmedText.Text)
+                       Assert.Equal("ver. 1.0.0", Forms.FrmAbout.lblVersion.Text)
                        Assert.StartsWith("Build: ", Forms.FrmAbout.LblDate.Text)
                        Forms.FrmAbout.ThirteenButton1.PerformClick()
                    End Sub)
