@@ -81,7 +81,6 @@ Module ModCheckVersion
         End If
     End Sub
     Public Sub CompareVersions()
-        'Converse to numbers only
         Verbose("Converting version to plain numbers ")
         Dim SLv As Version = Nothing, SRv As Version = Nothing
         Version.TryParse(LocalVersion, SLv)
